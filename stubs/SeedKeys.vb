@@ -1,8 +1,6 @@
 ' Stand-in for Windows' own registry: on the Windows the program was made for, the start-menu
 ' item and its subkeys already stand under HKEY_CLASSES_ROOT. This creates them, with no values,
 ' in the folder that MONO_REGISTRY_PATH names, so that Done can open them under Mono.
-Imports Microsoft.Win32
-
 Module SeedKeys
     Public ReadOnly Keys() As String = { _
         "CLSID\{2559a1f6-21d7-11d4-bdaf-00c04f60b9f0}", _

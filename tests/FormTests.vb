@@ -1,6 +1,3 @@
-Imports Microsoft.Win32
-Imports Start_Menu_Icon_Maker
-
 ''' <summary>The main form's jobs, run in this process on the tests' X display.</summary>
 Public Class FormTests
     Implements IDisposable
